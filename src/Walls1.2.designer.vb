@@ -1,0 +1,4 @@
+Partial Class Walls1
+    Inherits System.Windows.Forms.Form
+
+End Class
