@@ -1,3 +1,5 @@
+<Assembly: CollectionBehavior(DisableTestParallelization:=True)>
+
 Public Class MainFormTests
     <Fact>
     Public Sub MenuOpensAboutAndItsOkHidesIt()
@@ -7,6 +9,21 @@ Public Class MainFormTests
             Assert.True(main.AboutForm.Visible)
             main.AboutForm.Button1.PerformClick()
             Assert.False(main.AboutForm.Visible)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub CustomersKeepsItsTextOverCloseAndASecondShowing()
+        Using main As New FoundationEstimater2.MainForm
+            main.Show()
+            main.MenuCustomers.PerformClick()
+            Assert.True(main.CustomersForm.Visible)
+            main.CustomersForm.TxtHPhone.Text = "555-0100"
+            main.CustomersForm.BtnClose.PerformClick()
+            Assert.False(main.CustomersForm.Visible)
+            main.MenuCustomers.PerformClick()
+            Assert.True(main.CustomersForm.Visible)
+            Assert.Equal("555-0100", main.CustomersForm.TxtHPhone.Text)
         End Using
     End Sub
 End Class
