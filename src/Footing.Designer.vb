@@ -8,6 +8,7 @@ Partial Class Footing
 
         'This call is required by the Windows Form Designer.
         InitializeComponent()
+        InitializeComponentPart2()
 
     End Sub
 

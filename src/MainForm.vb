@@ -10,10 +10,12 @@ Public Class MainForm
     Friend AboutForm As New About
     Friend CustomersForm As New Customers
     Friend SlabForm As New Slab
+    Friend FootingForm As New Footing
 
     Friend WithEvents MainMenu1 As System.Windows.Forms.MainMenu
     Friend WithEvents MenuForms As System.Windows.Forms.MenuItem
     Friend WithEvents MenuSlab As System.Windows.Forms.MenuItem
+    Friend WithEvents MenuFooting As System.Windows.Forms.MenuItem
     Friend WithEvents MenuCustomers As System.Windows.Forms.MenuItem
     Friend WithEvents MenuAbout As System.Windows.Forms.MenuItem
     Friend WithEvents Label1 As System.Windows.Forms.Label
@@ -35,9 +37,10 @@ Public Class MainForm
         Me.MainMenu1 = New System.Windows.Forms.MainMenu
         Me.MenuForms = New System.Windows.Forms.MenuItem("&Forms")
         Me.MenuSlab = New System.Windows.Forms.MenuItem("&Slab")
+        Me.MenuFooting = New System.Windows.Forms.MenuItem("&Footing")
         Me.MenuCustomers = New System.Windows.Forms.MenuItem("&Customers")
         Me.MenuAbout = New System.Windows.Forms.MenuItem("&About")
-        Me.MenuForms.MenuItems.AddRange(New System.Windows.Forms.MenuItem() {Me.MenuSlab, Me.MenuCustomers, Me.MenuAbout})
+        Me.MenuForms.MenuItems.AddRange(New System.Windows.Forms.MenuItem() {Me.MenuSlab, Me.MenuFooting, Me.MenuCustomers, Me.MenuAbout})
         Me.MainMenu1.MenuItems.Add(Me.MenuForms)
         Me.Label1 = New System.Windows.Forms.Label
         Me.Label1.Location = New System.Drawing.Point(12, 15)
@@ -74,6 +77,10 @@ Public Class MainForm
         Me.SlabForm.Show()
     End Sub
 
+    Private Sub MenuFooting_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuFooting.Click
+        Me.FootingForm.Show()
+    End Sub
+
     Private Sub MenuCustomers_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuCustomers.Click
         Me.CustomersForm.Show()
     End Sub
@@ -94,34 +101,41 @@ Public Class MainForm
 
     Private Sub BtnLoad_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnLoad.Click
         Me.SlabForm.LoadSlabData()
+        Me.FootingForm.LoadFootingData()
     End Sub
 
     Private Sub BtnSearch_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnSearch.Click
         Dim IdNumber As Integer
         If Not JobNumber(IdNumber) Then Exit Sub
         Me.SlabForm.SearchLoad(IdNumber)
+        Me.FootingForm.SearchLoad(IdNumber)
     End Sub
 
     Private Sub BtnNext_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnNext.Click
         Me.SlabForm.Forward()
+        Me.FootingForm.Forward()
     End Sub
 
     Private Sub BtnPrevious_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnPrevious.Click
         Me.SlabForm.Reverse()
+        Me.FootingForm.Reverse()
     End Sub
 
     Private Sub BtnClear_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnClear.Click
         Me.SlabForm.ClearText()
+        Me.FootingForm.ClearText()
     End Sub
 
     Private Sub BtnNew_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnNew.Click
         Dim IdNumber As Integer
         If Not JobNumber(IdNumber) Then Exit Sub
         NewJob(Me.SlabForm, Me.SlabForm.DataSet11.DataSlab, "dataslab", IdNumber)
+        NewJob(Me.FootingForm, Me.FootingForm.DataSet11.DataFtg, "dataftg", IdNumber)
     End Sub
 
     Private Sub BtnSave_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnSave.Click
         SaveJob(Me.SlabForm, Me.SlabForm.DataSet11.DataSlab, "dataslab", Me.SlabForm.OleDbDataAdapter1)
+        SaveJob(Me.FootingForm, Me.FootingForm.DataSet11.DataFtg, "dataftg", Me.FootingForm.OleDbDataAdapter1)
     End Sub
 
     ' The data member is the one that the form's Forward and Reverse name: Mono's BindingContext
