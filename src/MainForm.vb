@@ -9,15 +9,19 @@ Public Class MainForm
 
     Friend AboutForm As New About
     Friend CustomersForm As New Customers
+    Friend WallsForm As New Walls1
     Friend SlabForm As New Slab
     Friend FootingForm As New Footing
 
     Friend WithEvents MainMenu1 As System.Windows.Forms.MainMenu
     Friend WithEvents MenuForms As System.Windows.Forms.MenuItem
+    Friend WithEvents MenuWalls As System.Windows.Forms.MenuItem
     Friend WithEvents MenuSlab As System.Windows.Forms.MenuItem
     Friend WithEvents MenuFooting As System.Windows.Forms.MenuItem
     Friend WithEvents MenuCustomers As System.Windows.Forms.MenuItem
     Friend WithEvents MenuAbout As System.Windows.Forms.MenuItem
+    Friend WithEvents MenuReports As System.Windows.Forms.MenuItem
+    Friend WithEvents MenuWallsReport As System.Windows.Forms.MenuItem
     Friend WithEvents Label1 As System.Windows.Forms.Label
     Friend WithEvents TxtJobNumber As System.Windows.Forms.TextBox
     Friend WithEvents BtnLoad As System.Windows.Forms.Button
@@ -36,12 +40,16 @@ Public Class MainForm
         MyBase.New()
         Me.MainMenu1 = New System.Windows.Forms.MainMenu
         Me.MenuForms = New System.Windows.Forms.MenuItem("&Forms")
+        Me.MenuWalls = New System.Windows.Forms.MenuItem("&Walls")
         Me.MenuSlab = New System.Windows.Forms.MenuItem("&Slab")
         Me.MenuFooting = New System.Windows.Forms.MenuItem("&Footing")
         Me.MenuCustomers = New System.Windows.Forms.MenuItem("&Customers")
         Me.MenuAbout = New System.Windows.Forms.MenuItem("&About")
-        Me.MenuForms.MenuItems.AddRange(New System.Windows.Forms.MenuItem() {Me.MenuSlab, Me.MenuFooting, Me.MenuCustomers, Me.MenuAbout})
-        Me.MainMenu1.MenuItems.Add(Me.MenuForms)
+        Me.MenuForms.MenuItems.AddRange(New System.Windows.Forms.MenuItem() {Me.MenuWalls, Me.MenuSlab, Me.MenuFooting, Me.MenuCustomers, Me.MenuAbout})
+        Me.MenuReports = New System.Windows.Forms.MenuItem("&Reports")
+        Me.MenuWallsReport = New System.Windows.Forms.MenuItem("&Walls")
+        Me.MenuReports.MenuItems.Add(Me.MenuWallsReport)
+        Me.MainMenu1.MenuItems.AddRange(New System.Windows.Forms.MenuItem() {Me.MenuForms, Me.MenuReports})
         Me.Label1 = New System.Windows.Forms.Label
         Me.Label1.Location = New System.Drawing.Point(12, 15)
         Me.Label1.Size = New System.Drawing.Size(90, 20)
@@ -73,6 +81,10 @@ Public Class MainForm
         Return command
     End Function
 
+    Private Sub MenuWalls_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuWalls.Click
+        Me.WallsForm.Show()
+    End Sub
+
     Private Sub MenuSlab_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuSlab.Click
         Me.SlabForm.Show()
     End Sub
@@ -89,6 +101,13 @@ Public Class MainForm
         Me.AboutForm.Show()
     End Sub
 
+    ''' <summary>Makes the walls report on the Walls form's data and prints it.</summary>
+    Private Sub MenuWallsReport_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuWallsReport.Click
+        Dim report As CrystalDecisions.CrystalReports.Engine.ReportDocument = New CachedWallReport().CreateReport()
+        report.SetDataSource(Me.WallsForm.DataSet11)
+        report.PrintToPrinter(1, False, 0, 0)
+    End Sub
+
     ''' <summary>The job number box as a number; a message and False when it is not one.</summary>
     Private Function JobNumber(ByRef IdNumber As Integer) As Boolean
         If Not IsNumeric(TxtJobNumber.Text) Then
@@ -100,6 +119,7 @@ Public Class MainForm
     End Function
 
     Private Sub BtnLoad_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnLoad.Click
+        Me.WallsForm.LoadWallsData()
         Me.SlabForm.LoadSlabData()
         Me.FootingForm.LoadFootingData()
     End Sub
@@ -107,21 +127,25 @@ Public Class MainForm
     Private Sub BtnSearch_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnSearch.Click
         Dim IdNumber As Integer
         If Not JobNumber(IdNumber) Then Exit Sub
+        Me.WallsForm.SearchLoad(IdNumber)
         Me.SlabForm.SearchLoad(IdNumber)
         Me.FootingForm.SearchLoad(IdNumber)
     End Sub
 
     Private Sub BtnNext_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnNext.Click
+        Me.WallsForm.Forward()
         Me.SlabForm.Forward()
         Me.FootingForm.Forward()
     End Sub
 
     Private Sub BtnPrevious_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnPrevious.Click
+        Me.WallsForm.Reverse()
         Me.SlabForm.Reverse()
         Me.FootingForm.Reverse()
     End Sub
 
     Private Sub BtnClear_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnClear.Click
+        Me.WallsForm.ClearText()
         Me.SlabForm.ClearText()
         Me.FootingForm.ClearText()
     End Sub
@@ -129,11 +153,13 @@ Public Class MainForm
     Private Sub BtnNew_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnNew.Click
         Dim IdNumber As Integer
         If Not JobNumber(IdNumber) Then Exit Sub
+        NewJob(Me.WallsForm, Me.WallsForm.DataSet11.DataWall, "Datawall", IdNumber)
         NewJob(Me.SlabForm, Me.SlabForm.DataSet11.DataSlab, "dataslab", IdNumber)
         NewJob(Me.FootingForm, Me.FootingForm.DataSet11.DataFtg, "dataftg", IdNumber)
     End Sub
 
     Private Sub BtnSave_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnSave.Click
+        SaveJob(Me.WallsForm, Me.WallsForm.DataSet11.DataWall, "Datawall", Me.WallsForm.OleDbDataAdapter1)
         SaveJob(Me.SlabForm, Me.SlabForm.DataSet11.DataSlab, "dataslab", Me.SlabForm.OleDbDataAdapter1)
         SaveJob(Me.FootingForm, Me.FootingForm.DataSet11.DataFtg, "dataftg", Me.FootingForm.OleDbDataAdapter1)
     End Sub

@@ -3,6 +3,7 @@ Partial Public Class Walls1
 
     Public Sub New()
         InitializeComponent()
+        InitializeComponentPart8()
     End Sub
 
     Protected Overrides Sub Dispose(ByVal disposing As Boolean)

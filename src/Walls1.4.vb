@@ -49,9 +49,9 @@ Partial Public Class Walls1
         '_________________________________________________________________________
     End Sub
     Sub Reverse()
-        ' BindingContext matches the data member without regard to case, so "datawall" reaches the
-        ' same manager as Forward. Stepping back from the first row leaves the position at zero.
-        Me.BindingContext(Me.DataSet11, "datawall").Position -= 1
+        ' The data member is written as in Forward: Mono's BindingContext tells members apart by
+        ' case. Stepping back from the first row leaves the position at zero.
+        Me.BindingContext(Me.DataSet11, "Datawall").Position -= 1
     End Sub
     ''' <summary>
     ''' Resets the entries for all five walls, the job-wide options, the totals and the hidden

@@ -74,9 +74,9 @@ Public Class FootingTests
     Public Sub LeaveRefusesWhatIsNotANumberAndPassesABlank()
         Using form As New Footing
             form.TxtPierNo.Text = "four"
-            Assert.Equal(New String() {"ERROR"}, DialogsShownBy(Sub() LeaveBox(form.TxtPierNo)).ToArray())
+            Assert.Equal(New String() {"ERROR"}, DialogsShownBy(Sub() UserEvent(form.TxtPierNo, "Leave")).ToArray())
             Assert.Equal("", form.TxtPierNo.Text)
-            Assert.Empty(DialogsShownBy(Sub() LeaveBox(form.TxtPierNo)))
+            Assert.Empty(DialogsShownBy(Sub() UserEvent(form.TxtPierNo, "Leave")))
         End Using
     End Sub
 End Class

@@ -73,9 +73,9 @@ Public Class SlabTests
     Public Sub LeaveRefusesWhatIsNotANumberAndPassesABlank()
         Using form As New Slab
             form.TxtS1SF.Text = "abc"
-            Assert.Equal(New String() {"ERROR"}, DialogsShownBy(Sub() LeaveBox(form.TxtS1SF)).ToArray())
+            Assert.Equal(New String() {"ERROR"}, DialogsShownBy(Sub() UserEvent(form.TxtS1SF, "Leave")).ToArray())
             Assert.Equal("", form.TxtS1SF.Text)
-            Assert.Empty(DialogsShownBy(Sub() LeaveBox(form.TxtS1SF)))
+            Assert.Empty(DialogsShownBy(Sub() UserEvent(form.TxtS1SF, "Leave")))
         End Using
     End Sub
 
@@ -84,13 +84,13 @@ Public Class SlabTests
         Using form As New Slab
             For Each box As TextBox In New TextBox() {form.TxtS1T, form.TxtS2T, form.TxtS3T, form.TxtPT, form.TxtWT}
                 box.Text = "1.5"
-                Assert.Empty(DialogsShownBy(Sub() LeaveBox(box)))
+                Assert.Empty(DialogsShownBy(Sub() UserEvent(box, "Leave")))
                 Assert.Equal("1.5", box.Text)
                 box.Text = "8.6"
-                Assert.Single(DialogsShownBy(Sub() LeaveBox(box)))
+                Assert.Single(DialogsShownBy(Sub() UserEvent(box, "Leave")))
                 Assert.Equal("", box.Text)
                 box.Text = "1"
-                Assert.Single(DialogsShownBy(Sub() LeaveBox(box)))
+                Assert.Single(DialogsShownBy(Sub() UserEvent(box, "Leave")))
                 Assert.Equal("", box.Text)
             Next
         End Using

@@ -9,9 +9,9 @@ Public Module TestSupport
         Environment.SetEnvironmentVariable("FOUNDATION_DB", Path.Combine(Path.GetTempPath(), Guid.NewGuid().ToString() & ".db"))
     End Sub
 
-    ''' <summary>Raises the box's Leave event, as focus moving on does.</summary>
-    Public Sub LeaveBox(ByVal box As Control)
-        GetType(Control).GetMethod("OnLeave", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(box, New Object() {EventArgs.Empty})
+    ''' <summary>Raises a control's event as the user does: "Leave" as focus moves on, "Click" as a click.</summary>
+    Public Sub UserEvent(ByVal control As Control, ByVal eventName As String)
+        control.GetType().GetMethod("On" & eventName, BindingFlags.NonPublic Or BindingFlags.Instance, Nothing, New Type() {GetType(EventArgs)}, Nothing).Invoke(control, New Object() {EventArgs.Empty})
     End Sub
 
     ''' <summary>Runs the action, closing each dialog it shows; returns the dialogs' captions.</summary>
