@@ -10,12 +10,14 @@ Public Class MainForm
     Friend AboutForm As New About
     Friend CustomersForm As New Customers
     Friend WallsForm As New Walls1
+    Friend Walls2Form As New walls2
     Friend SlabForm As New Slab
     Friend FootingForm As New Footing
 
     Friend WithEvents MainMenu1 As System.Windows.Forms.MainMenu
     Friend WithEvents MenuForms As System.Windows.Forms.MenuItem
     Friend WithEvents MenuWalls As System.Windows.Forms.MenuItem
+    Friend WithEvents MenuWalls2 As System.Windows.Forms.MenuItem
     Friend WithEvents MenuSlab As System.Windows.Forms.MenuItem
     Friend WithEvents MenuFooting As System.Windows.Forms.MenuItem
     Friend WithEvents MenuCustomers As System.Windows.Forms.MenuItem
@@ -41,11 +43,12 @@ Public Class MainForm
         Me.MainMenu1 = New System.Windows.Forms.MainMenu
         Me.MenuForms = New System.Windows.Forms.MenuItem("&Forms")
         Me.MenuWalls = New System.Windows.Forms.MenuItem("&Walls")
+        Me.MenuWalls2 = New System.Windows.Forms.MenuItem("Walls &6-8")
         Me.MenuSlab = New System.Windows.Forms.MenuItem("&Slab")
         Me.MenuFooting = New System.Windows.Forms.MenuItem("&Footing")
         Me.MenuCustomers = New System.Windows.Forms.MenuItem("&Customers")
         Me.MenuAbout = New System.Windows.Forms.MenuItem("&About")
-        Me.MenuForms.MenuItems.AddRange(New System.Windows.Forms.MenuItem() {Me.MenuWalls, Me.MenuSlab, Me.MenuFooting, Me.MenuCustomers, Me.MenuAbout})
+        Me.MenuForms.MenuItems.AddRange(New System.Windows.Forms.MenuItem() {Me.MenuWalls, Me.MenuWalls2, Me.MenuSlab, Me.MenuFooting, Me.MenuCustomers, Me.MenuAbout})
         Me.MenuReports = New System.Windows.Forms.MenuItem("&Reports")
         Me.MenuWallsReport = New System.Windows.Forms.MenuItem("&Walls")
         Me.MenuReports.MenuItems.Add(Me.MenuWallsReport)
@@ -85,6 +88,10 @@ Public Class MainForm
         Me.WallsForm.Show()
     End Sub
 
+    Private Sub MenuWalls2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuWalls2.Click
+        Me.Walls2Form.Show()
+    End Sub
+
     Private Sub MenuSlab_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuSlab.Click
         Me.SlabForm.Show()
     End Sub
@@ -120,6 +127,7 @@ Public Class MainForm
 
     Private Sub BtnLoad_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnLoad.Click
         Me.WallsForm.LoadWallsData()
+        Me.Walls2Form.LoadWalls2Data()
         Me.SlabForm.LoadSlabData()
         Me.FootingForm.LoadFootingData()
     End Sub
@@ -128,24 +136,28 @@ Public Class MainForm
         Dim IdNumber As Integer
         If Not JobNumber(IdNumber) Then Exit Sub
         Me.WallsForm.SearchLoad(IdNumber)
+        Me.Walls2Form.Walls2SearchLoad(IdNumber)
         Me.SlabForm.SearchLoad(IdNumber)
         Me.FootingForm.SearchLoad(IdNumber)
     End Sub
 
     Private Sub BtnNext_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnNext.Click
         Me.WallsForm.Forward()
+        Me.Walls2Form.Forward()
         Me.SlabForm.Forward()
         Me.FootingForm.Forward()
     End Sub
 
     Private Sub BtnPrevious_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnPrevious.Click
         Me.WallsForm.Reverse()
+        Me.Walls2Form.Reverse()
         Me.SlabForm.Reverse()
         Me.FootingForm.Reverse()
     End Sub
 
     Private Sub BtnClear_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnClear.Click
         Me.WallsForm.ClearText()
+        Me.Walls2Form.ClearText()
         Me.SlabForm.ClearText()
         Me.FootingForm.ClearText()
     End Sub
@@ -154,12 +166,14 @@ Public Class MainForm
         Dim IdNumber As Integer
         If Not JobNumber(IdNumber) Then Exit Sub
         NewJob(Me.WallsForm, Me.WallsForm.DataSet11.DataWall, "Datawall", IdNumber)
+        NewJob(Me.Walls2Form, Me.Walls2Form.DataSet11.DataWalls2, "Datawalls2", IdNumber)
         NewJob(Me.SlabForm, Me.SlabForm.DataSet11.DataSlab, "dataslab", IdNumber)
         NewJob(Me.FootingForm, Me.FootingForm.DataSet11.DataFtg, "dataftg", IdNumber)
     End Sub
 
     Private Sub BtnSave_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnSave.Click
         SaveJob(Me.WallsForm, Me.WallsForm.DataSet11.DataWall, "Datawall", Me.WallsForm.OleDbDataAdapter1)
+        SaveJob(Me.Walls2Form, Me.Walls2Form.DataSet11.DataWalls2, "Datawalls2", Me.Walls2Form.OleDbDataAdapter1)
         SaveJob(Me.SlabForm, Me.SlabForm.DataSet11.DataSlab, "dataslab", Me.SlabForm.OleDbDataAdapter1)
         SaveJob(Me.FootingForm, Me.FootingForm.DataSet11.DataFtg, "dataftg", Me.FootingForm.OleDbDataAdapter1)
     End Sub

@@ -116,7 +116,8 @@ Partial Public Class walls2
         End With
     End Sub
     Public Sub Reverse()
-        With Me.BindingContext(DataSet11, "datawalls2")
+        ' The data member is written as in Forward: Mono's BindingContext tells members apart by case.
+        With Me.BindingContext(DataSet11, "Datawalls2")
             ' Stepping back from the first record stays at position 0 for the same reason.
             .Position() = .Position - 1
         End With

@@ -26,4 +26,15 @@ Public Class MainFormTests
             Assert.Equal("555-0100", main.CustomersForm.TxtHPhone.Text)
         End Using
     End Sub
+
+    <Fact>
+    Public Sub AJobNumberThatIsNotANumberGetsTheMessage()
+        Using main As New FoundationEstimater2.MainForm
+            main.Show()
+            main.TxtJobNumber.Text = "12a"
+            Assert.Equal(New String() {"ERROR"}, DialogsShownBy(Sub() main.BtnSearch.PerformClick()).ToArray())
+            Assert.Equal(New String() {"ERROR"}, DialogsShownBy(Sub() main.BtnNew.PerformClick()).ToArray())
+            Assert.Equal(0, main.SlabForm.DataSet11.DataSlab.Count)
+        End Using
+    End Sub
 End Class
