@@ -185,6 +185,12 @@ Public Class MainForm
     Private Sub NewJob(ByVal form As System.Windows.Forms.Form, ByVal table As DataTable, ByVal member As String, ByVal IdNumber As Integer)
         Dim row As DataRow = table.NewRow()
         row("IdNumber") = IdNumber
+        ' The adapters' SQL finds a row by its Yes/No and Currency columns with no null check, as
+        ' Jet keeps them: a new job starts them at No and 0.
+        For Each column As DataColumn In table.Columns
+            If column.DataType Is GetType(Boolean) Then row(column) = False
+            If column.DataType Is GetType(Decimal) Then row(column) = 0D
+        Next
         table.Rows.Add(row)
         With form.BindingContext(table.DataSet, member)
             .Position = .Count - 1

@@ -34,6 +34,24 @@ Public Class WallsTests
     End Sub
 
     <Fact>
+    Public Sub ASavedJobTakesAnotherEditAndSave()
+        UseFreshDatabase()
+        Using main As New MainForm
+            main.Show()
+            SaveJob(main, "303", "64")
+            main.WallsForm.TxtW1Lf.Text = "70"
+            main.BtnSave.PerformClick()
+        End Using
+        Using main As New MainForm
+            main.Show()
+            main.MenuWalls.PerformClick()
+            main.TxtJobNumber.Text = "303"
+            main.BtnSearch.PerformClick()
+            Assert.Equal("70", main.WallsForm.TxtW1Lf.Text)
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub LoadBringsAllJobsAndNextAndPreviousStopAtTheEnds()
         UseFreshDatabase()
         Using main As New MainForm
