@@ -200,6 +200,7 @@ Public Class MainForm
     ''' <summary>Ends the current edit of a data form and writes its table's rows back through its adapter.</summary>
     Private Sub SaveJob(ByVal form As System.Windows.Forms.Form, ByVal table As DataTable, ByVal member As String, ByVal adapter As OleDbDataAdapter)
         With form.BindingContext(table.DataSet, member)
+            ' Mono's EndCurrentEdit does not take the controls' values itself: each binding writes its own.
             For Each bound As System.Windows.Forms.Binding In .Bindings
                 bound.WriteValue()
             Next
