@@ -10,6 +10,8 @@ Public Class Customers
         InitializeComponent()
 
         'Add any initialization after the InitializeComponent() call
+        ' The border style is set after the client size, so set it again to keep the whole layout in view.
+        Me.ClientSize = New System.Drawing.Size(491, 189)
 
     End Sub
 

@@ -18,6 +18,7 @@ Public Class MainFormTests
             main.Show()
             main.MenuCustomers.PerformClick()
             Assert.True(main.CustomersForm.Visible)
+            Assert.True(main.CustomersForm.ClientRectangle.Contains(main.CustomersForm.BtnClose.Bounds))
             main.CustomersForm.TxtHPhone.Text = "555-0100"
             main.CustomersForm.BtnClose.PerformClick()
             Assert.False(main.CustomersForm.Visible)
