@@ -115,9 +115,9 @@ Public Class MainForm
         report.PrintToPrinter(1, False, 0, 0)
     End Sub
 
-    ''' <summary>The job number box as a number; a message and False when it is not one.</summary>
+    ''' <summary>The job number box as a number; a message and False when it is not one, or is past the Integer range.</summary>
     Private Function JobNumber(ByRef IdNumber As Integer) As Boolean
-        If Not IsNumeric(TxtJobNumber.Text) Then
+        If Not IsNumeric(TxtJobNumber.Text) OrElse Math.Abs(CType(TxtJobNumber.Text, Double)) > Integer.MaxValue Then
             MsgBox("Please use numbers only...", MsgBoxStyle.Critical, "ERROR")
             Return False
         End If

@@ -13,7 +13,7 @@ Partial Public Class Slab
 
 
     Private Sub TxtS1T_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles TxtS1T.Leave
-        Dim x As Integer
+        Dim x As Double
 
         ' A blank box is accepted with no message, so the thickness is optional here. A rejected
         ' entry is also blanked. Because Leave does not hold focus, the user can move on and the
@@ -26,10 +26,11 @@ Partial Public Class Slab
             TxtS1T.Text = ""
             Exit Sub
         Else
-            ' CType rounds to the nearest whole number, with halves going to the even neighbour,
-            ' before the range test. So "1.5" becomes 2 and "8.5" becomes 8, and both pass. "8.6"
-            ' becomes 9 and is rejected. The text in the box is left exactly as typed.
-            x = CType(TxtS1T.Text, Integer)
+            ' Math.Round rounds to the nearest whole number, with halves going to the even
+            ' neighbour, before the range test. So "1.5" becomes 2 and "8.5" becomes 8, and both
+            ' pass. "8.6" becomes 9 and is rejected, as is any larger number. The text in the box
+            ' is left exactly as typed.
+            x = Math.Round(CType(TxtS1T.Text, Double))
         End If
 
         ' Only whole inches from 2 to 8 are kept. Anything outside that range is blanked after the
@@ -46,7 +47,7 @@ Partial Public Class Slab
         End If
     End Sub
     Private Sub TxtS2T_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles TxtS2T.Leave
-        Dim x As Integer
+        Dim x As Double
 
         If TxtS2T.Text = "" Then
             Exit Sub
@@ -57,7 +58,7 @@ Partial Public Class Slab
         Else
             ' Same rounding as the slab 1 check: the whole-number value is tested, not the text as
             ' typed.
-            x = CType(TxtS2T.Text, Integer)
+            x = Math.Round(CType(TxtS2T.Text, Double))
         End If
 
         If x < 2 Then
@@ -73,7 +74,7 @@ Partial Public Class Slab
 
     End Sub
     Private Sub TxtS3T_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles TxtS3T.Leave
-        Dim x As Integer
+        Dim x As Double
 
         If TxtS3T.Text = "" Then
             Exit Sub
@@ -84,7 +85,7 @@ Partial Public Class Slab
         Else
             ' Same rounding as the slab 1 check: the whole-number value is tested, not the text as
             ' typed.
-            x = CType(TxtS3T.Text, Integer)
+            x = Math.Round(CType(TxtS3T.Text, Double))
         End If
 
         If x < 2 Then
@@ -100,7 +101,7 @@ Partial Public Class Slab
 
     End Sub
     Private Sub TxtPT_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles TxtPT.Leave
-        Dim x As Integer
+        Dim x As Double
 
         If TxtPT.Text = "" Then
             Exit Sub
@@ -111,7 +112,7 @@ Partial Public Class Slab
         Else
             ' Same rounding as the slab 1 check: the whole-number value is tested, not the text as
             ' typed.
-            x = CType(TxtPT.Text, Integer)
+            x = Math.Round(CType(TxtPT.Text, Double))
         End If
 
         If x < 2 Then
@@ -127,7 +128,7 @@ Partial Public Class Slab
 
     End Sub
     Private Sub TxtWT_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles TxtWT.Leave
-        Dim x As Integer
+        Dim x As Double
 
         If TxtWT.Text = "" Then
             Exit Sub
@@ -138,7 +139,7 @@ Partial Public Class Slab
         Else
             ' Same rounding as the slab 1 check: the whole-number value is tested, not the text as
             ' typed.
-            x = CType(TxtWT.Text, Integer)
+            x = Math.Round(CType(TxtWT.Text, Double))
         End If
 
         If x < 2 Then

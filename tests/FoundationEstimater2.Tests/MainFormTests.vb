@@ -35,6 +35,8 @@ Public Class MainFormTests
             main.TxtJobNumber.Text = "12a"
             Assert.Equal(New String() {"ERROR"}, DialogsShownBy(Sub() main.BtnSearch.PerformClick()).ToArray())
             Assert.Equal(New String() {"ERROR"}, DialogsShownBy(Sub() main.BtnNew.PerformClick()).ToArray())
+            main.TxtJobNumber.Text = "99999999999"
+            Assert.Equal(New String() {"ERROR"}, DialogsShownBy(Sub() main.BtnSearch.PerformClick()).ToArray())
             Assert.Equal(0, main.SlabForm.DataSet11.DataSlab.Count)
         End Using
     End Sub

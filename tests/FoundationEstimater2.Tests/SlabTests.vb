@@ -92,6 +92,9 @@ Public Class SlabTests
                 box.Text = "1"
                 Assert.Single(DialogsShownBy(Sub() UserEvent(box, "Leave")))
                 Assert.Equal("", box.Text)
+                box.Text = "99999999999"
+                Assert.Single(DialogsShownBy(Sub() UserEvent(box, "Leave")))
+                Assert.Equal("", box.Text)
             Next
         End Using
     End Sub
