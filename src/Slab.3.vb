@@ -21,8 +21,7 @@ Partial Public Class Slab
         If TxtS1T.Text = "" Then
             Exit Sub
         ElseIf Not IsNumeric(TxtS1T.Text) Then
-            ' Style 16 shows the critical (stop) icon.
-            MsgBox("Please use numbers only...", 16, "ERROR")
+            MsgBox("Please use numbers only...", MsgBoxStyle.Critical, "ERROR")
             TxtS1T.Text = ""
             Exit Sub
         Else
@@ -52,7 +51,7 @@ Partial Public Class Slab
         If TxtS2T.Text = "" Then
             Exit Sub
         ElseIf Not IsNumeric(TxtS2T.Text) Then
-            MsgBox("Please use numbers only...", 16, "ERROR")
+            MsgBox("Please use numbers only...", MsgBoxStyle.Critical, "ERROR")
             TxtS2T.Text = ""
             Exit Sub
         Else
@@ -79,7 +78,7 @@ Partial Public Class Slab
         If TxtS3T.Text = "" Then
             Exit Sub
         ElseIf Not IsNumeric(TxtS3T.Text) Then
-            MsgBox("Please use numbers only...", 16, "ERROR")
+            MsgBox("Please use numbers only...", MsgBoxStyle.Critical, "ERROR")
             TxtS3T.Text = ""
             Exit Sub
         Else
@@ -106,7 +105,7 @@ Partial Public Class Slab
         If TxtPT.Text = "" Then
             Exit Sub
         ElseIf Not IsNumeric(TxtPT.Text) Then
-            MsgBox("Please use numbers only...", 16, "ERROR")
+            MsgBox("Please use numbers only...", MsgBoxStyle.Critical, "ERROR")
             TxtPT.Text = ""
             Exit Sub
         Else
@@ -133,7 +132,7 @@ Partial Public Class Slab
         If TxtWT.Text = "" Then
             Exit Sub
         ElseIf Not IsNumeric(TxtWT.Text) Then
-            MsgBox("Please use numbers only...", 16, "ERROR")
+            MsgBox("Please use numbers only...", MsgBoxStyle.Critical, "ERROR")
             TxtWT.Text = ""
             Exit Sub
         Else
@@ -275,7 +274,7 @@ Partial Public Class Slab
         If NumCheck = Num Then
             Exit Sub
         Else
-            MsgBox("Please use numbers only...", 16, "ERROR")
+            MsgBox("Please use numbers only...", MsgBoxStyle.Critical, "ERROR")
             TxtS1SF.Text = ""
         End If
 
@@ -294,7 +293,7 @@ Partial Public Class Slab
         If NumCheck = Num Then
             Exit Sub
         Else
-            MsgBox("Please use numbers only...", 16, "ERROR")
+            MsgBox("Please use numbers only...", MsgBoxStyle.Critical, "ERROR")
             TxtS1Waste.Text = ""
         End If
 
@@ -313,7 +312,7 @@ Partial Public Class Slab
         If NumCheck = Num Then
             Exit Sub
         Else
-            MsgBox("Please use numbers only...", 16, "ERROR")
+            MsgBox("Please use numbers only...", MsgBoxStyle.Critical, "ERROR")
             TxtS2Waste.Text = ""
         End If
 
@@ -332,7 +331,7 @@ Partial Public Class Slab
         If NumCheck = Num Then
             Exit Sub
         Else
-            MsgBox("Please use numbers only...", 16, "ERROR")
+            MsgBox("Please use numbers only...", MsgBoxStyle.Critical, "ERROR")
             TxtS2SF.Text = ""
         End If
 
@@ -351,7 +350,7 @@ Partial Public Class Slab
         If NumCheck = Num Then
             Exit Sub
         Else
-            MsgBox("Please use numbers only...", 16, "ERROR")
+            MsgBox("Please use numbers only...", MsgBoxStyle.Critical, "ERROR")
             TxtS3Waste.Text = ""
         End If
 
@@ -370,7 +369,7 @@ Partial Public Class Slab
         If NumCheck = Num Then
             Exit Sub
         Else
-            MsgBox("Please use numbers only...", 16, "ERROR")
+            MsgBox("Please use numbers only...", MsgBoxStyle.Critical, "ERROR")
             TxtS3SF.Text = ""
         End If
 
@@ -389,7 +388,7 @@ Partial Public Class Slab
         If NumCheck = Num Then
             Exit Sub
         Else
-            MsgBox("Please use numbers only...", 16, "ERROR")
+            MsgBox("Please use numbers only...", MsgBoxStyle.Critical, "ERROR")
             TxtPSF.Text = ""
         End If
 
@@ -408,7 +407,7 @@ Partial Public Class Slab
         If NumCheck = Num Then
             Exit Sub
         Else
-            MsgBox("Please use numbers only...", 16, "ERROR")
+            MsgBox("Please use numbers only...", MsgBoxStyle.Critical, "ERROR")
             TxtPW.Text = ""
         End If
 
@@ -427,7 +426,7 @@ Partial Public Class Slab
         If NumCheck = Num Then
             Exit Sub
         Else
-            MsgBox("Please use numbers only...", 16, "ERROR")
+            MsgBox("Please use numbers only...", MsgBoxStyle.Critical, "ERROR")
             TxtWWaste.Text = ""
         End If
 
@@ -446,7 +445,7 @@ Partial Public Class Slab
         If NumCheck = Num Then
             Exit Sub
         Else
-            MsgBox("Please use numbers only...", 16, "ERROR")
+            MsgBox("Please use numbers only...", MsgBoxStyle.Critical, "ERROR")
             TxtWSF.Text = ""
         End If
 
@@ -469,7 +468,7 @@ Partial Public Class Slab
         If NumCheck = Num Then
             Exit Sub
         Else
-            MsgBox("Please use numbers only...", 16, "ERROR")
+            MsgBox("Please use numbers only...", MsgBoxStyle.Critical, "ERROR")
             TxtBTDepth.Text = ""
         End If
 
@@ -488,7 +487,7 @@ Partial Public Class Slab
         If NumCheck = Num Then
             Exit Sub
         Else
-            MsgBox("Please use numbers only...", 16, "ERROR")
+            MsgBox("Please use numbers only...", MsgBoxStyle.Critical, "ERROR")
             TxtBT2Depth.Text = ""
         End If
 
@@ -510,7 +509,7 @@ Partial Public Class Slab
         If NumCheck = Num Then
             Exit Sub
         Else
-            MsgBox("Please use numbers only...", 16, "ERROR")
+            MsgBox("Please use numbers only...", MsgBoxStyle.Critical, "ERROR")
             TxtS1HLF.Text = ""
         End If
 
@@ -529,7 +528,7 @@ Partial Public Class Slab
         If NumCheck = Num Then
             Exit Sub
         Else
-            MsgBox("Please use numbers only...", 16, "ERROR")
+            MsgBox("Please use numbers only...", MsgBoxStyle.Critical, "ERROR")
             TxtS2HLF.Text = ""
         End If
 
@@ -548,7 +547,7 @@ Partial Public Class Slab
         If NumCheck = Num Then
             Exit Sub
         Else
-            MsgBox("Please use numbers only...", 16, "ERROR")
+            MsgBox("Please use numbers only...", MsgBoxStyle.Critical, "ERROR")
             Txts3HLF.Text = ""
         End If
 
@@ -570,7 +569,7 @@ Partial Public Class Slab
         If NumCheck = Num Then
             Exit Sub
         Else
-            MsgBox("Please use numbers only...", 16, "ERROR")
+            MsgBox("Please use numbers only...", MsgBoxStyle.Critical, "ERROR")
             TxtS1HBar.Text = ""
         End If
 
@@ -589,7 +588,7 @@ Partial Public Class Slab
         If NumCheck = Num Then
             Exit Sub
         Else
-            MsgBox("Please use numbers only...", 16, "ERROR")
+            MsgBox("Please use numbers only...", MsgBoxStyle.Critical, "ERROR")
             TxtS2HBar.Text = ""
         End If
 
@@ -608,7 +607,7 @@ Partial Public Class Slab
         If NumCheck = Num Then
             Exit Sub
         Else
-            MsgBox("Please use numbers only...", 16, "ERROR")
+            MsgBox("Please use numbers only...", MsgBoxStyle.Critical, "ERROR")
             TxtS3HBar.Text = ""
         End If
 

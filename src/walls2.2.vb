@@ -137,9 +137,8 @@ Partial Public Class walls2
         End If
         If blnIsNumeric = True Then
         Else
-            ' Style 16 is the critical stop icon. The bad entry is then wiped rather than
-            ' corrected, and focus still moves on.
-            MsgBox("Please use numbers only...", 16, "ERROR")
+            ' The bad entry is wiped rather than corrected, and focus still moves on.
+            MsgBox("Please use numbers only...", MsgBoxStyle.Critical, "ERROR")
             TxtW6Lf.Text = ""
         End If
     End Sub
@@ -154,7 +153,7 @@ Partial Public Class walls2
         End If
         If blnIsNumeric = True Then
         Else
-            MsgBox("Please use numbers only...", 16, "ERROR")
+            MsgBox("Please use numbers only...", MsgBoxStyle.Critical, "ERROR")
             TxtW6HBar.Text = ""
         End If
     End Sub
@@ -169,7 +168,7 @@ Partial Public Class walls2
         End If
         If blnIsNumeric = True Then
         Else
-            MsgBox("Please use numbers only...", 16, "ERROR")
+            MsgBox("Please use numbers only...", MsgBoxStyle.Critical, "ERROR")
             TxtW6Wind.Text = ""
         End If
     End Sub
@@ -184,7 +183,7 @@ Partial Public Class walls2
         End If
         If blnIsNumeric = True Then
         Else
-            MsgBox("Please use numbers only...", 16, "ERROR")
+            MsgBox("Please use numbers only...", MsgBoxStyle.Critical, "ERROR")
             TxtW7HBar.Text = ""
         End If
     End Sub
@@ -199,7 +198,7 @@ Partial Public Class walls2
         End If
         If blnIsNumeric = True Then
         Else
-            MsgBox("Please use numbers only...", 16, "ERROR")
+            MsgBox("Please use numbers only...", MsgBoxStyle.Critical, "ERROR")
             TxtW7Wind.Text = ""
         End If
     End Sub
@@ -214,7 +213,7 @@ Partial Public Class walls2
         End If
         If blnIsNumeric = True Then
         Else
-            MsgBox("Please use numbers only...", 16, "ERROR")
+            MsgBox("Please use numbers only...", MsgBoxStyle.Critical, "ERROR")
             TxtW7Lf.Text = ""
         End If
     End Sub
@@ -229,7 +228,7 @@ Partial Public Class walls2
         End If
         If blnIsNumeric = True Then
         Else
-            MsgBox("Please use numbers only...", 16, "ERROR")
+            MsgBox("Please use numbers only...", MsgBoxStyle.Critical, "ERROR")
             TxtW8HBar.Text = ""
         End If
     End Sub
@@ -244,7 +243,7 @@ Partial Public Class walls2
         End If
         If blnIsNumeric = True Then
         Else
-            MsgBox("Please use numbers only...", 16, "ERROR")
+            MsgBox("Please use numbers only...", MsgBoxStyle.Critical, "ERROR")
             TxtW8Wind.Text = ""
         End If
     End Sub
@@ -259,7 +258,7 @@ Partial Public Class walls2
         End If
         If blnIsNumeric = True Then
         Else
-            MsgBox("Please use numbers only...", 16, "ERROR")
+            MsgBox("Please use numbers only...", MsgBoxStyle.Critical, "ERROR")
             TxtW8Lf.Text = ""
         End If
     End Sub
