@@ -83,18 +83,13 @@ Partial Public Class Footing
 #Region "Data Input Validation"
 
     ''' <summary>
-    ''' Blank is accepted and left alone. iSearchString is always True, so the handler exits
-    ''' whenever the text is numeric. Otherwise the user is warned and the field is emptied, while
-    ''' focus still moves on. Every Leave handler below follows this same pattern for its own text
-    ''' box.
+    ''' Blank or numeric text is accepted and left alone. Otherwise the user is warned and the
+    ''' field is emptied, while focus still moves on. Every Leave handler below follows this same
+    ''' pattern for its own text box.
     ''' </summary>
     Private Sub TxtF2Waste_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles TxtF2Waste.Leave
-        Dim iSearchString As Boolean = True
-
-        Dim s_SearchString As String = TxtF2Waste.Text
         If TxtF2Waste.Text = "" Then Exit Sub
-        Dim b_iFound As Boolean = IsNumeric(s_SearchString)
-        If b_iFound = iSearchString Then Exit Sub
+        If IsNumeric(TxtF2Waste.Text) Then Exit Sub
 
         MsgBox("Please use numbers only...", MsgBoxStyle.Critical, "ERROR")
         TxtF2Waste.Text = ""
@@ -102,48 +97,32 @@ Partial Public Class Footing
 
 
     Private Sub TxtPierNo_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles TxtPierNo.Leave
-        Dim iSearchString As Boolean = True
-
-        Dim s_SearchString As String = TxtPierNo.Text
         If TxtPierNo.Text = "" Then Exit Sub
-        Dim b_iFound As Boolean = IsNumeric(s_SearchString)
-        If b_iFound = iSearchString Then Exit Sub
+        If IsNumeric(TxtPierNo.Text) Then Exit Sub
 
         MsgBox("Please use numbers only...", MsgBoxStyle.Critical, "ERROR")
         TxtPierNo.Text = ""
     End Sub
 
     Private Sub TxtF2HBar_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles TxtF2HBar.Leave
-        Dim iSearchString As Boolean = True
-
-        Dim s_SearchString As String = TxtF2HBar.Text
         If TxtF2HBar.Text = "" Then Exit Sub
-        Dim b_iFound As Boolean = IsNumeric(s_SearchString)
-        If b_iFound = iSearchString Then Exit Sub
+        If IsNumeric(TxtF2HBar.Text) Then Exit Sub
 
         MsgBox("Please use numbers only...", MsgBoxStyle.Critical, "ERROR")
         TxtF2HBar.Text = ""
     End Sub
 
     Private Sub TxtF2Bulk_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles TxtF2Bulk.Leave
-        Dim iSearchString As Boolean = True
-
-        Dim s_SearchString As String = TxtF2Bulk.Text
         If TxtF2Bulk.Text = "" Then Exit Sub
-        Dim b_iFound As Boolean = IsNumeric(s_SearchString)
-        If b_iFound = iSearchString Then Exit Sub
+        If IsNumeric(TxtF2Bulk.Text) Then Exit Sub
 
         MsgBox("Please use numbers only...", MsgBoxStyle.Critical, "ERROR")
         TxtF2Bulk.Text = ""
     End Sub
 
     Private Sub TxtF2Lf_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles TxtF2Lf.Leave
-        Dim iSearchString As Boolean = True
-
-        Dim s_SearchString As String = TxtF2Lf.Text
         If TxtF2Lf.Text = "" Then Exit Sub
-        Dim b_iFound As Boolean = IsNumeric(s_SearchString)
-        If b_iFound = iSearchString Then Exit Sub
+        If IsNumeric(TxtF2Lf.Text) Then Exit Sub
 
         MsgBox("Please use numbers only...", MsgBoxStyle.Critical, "ERROR")
         TxtF2Lf.Text = ""
@@ -151,50 +130,32 @@ Partial Public Class Footing
 
 
     Private Sub TxtF1Waste_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles TxtF1Waste.Leave
-        Dim iSearchString As Boolean = True
-
-        Dim s_SearchString As String = TxtF1Waste.Text
         If TxtF1Waste.Text = "" Then Exit Sub
-        Dim b_iFound As Boolean = IsNumeric(s_SearchString)
-        If b_iFound = iSearchString Then Exit Sub
+        If IsNumeric(TxtF1Waste.Text) Then Exit Sub
 
         MsgBox("Please use numbers only...", MsgBoxStyle.Critical, "ERROR")
         TxtF1Waste.Text = ""
     End Sub
 
     Private Sub TxtF1HBar_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles TxtF1HBar.Leave
-        Dim iSearchString As Boolean = True
-
-        Dim s_SearchString As String = TxtF1HBar.Text
         If TxtF1HBar.Text = "" Then Exit Sub
-        Dim b_iFound As Boolean = IsNumeric(s_SearchString)
-        If b_iFound = iSearchString Then Exit Sub
+        If IsNumeric(TxtF1HBar.Text) Then Exit Sub
 
         MsgBox("Please use numbers only...", MsgBoxStyle.Critical, "ERROR")
         TxtF1HBar.Text = ""
     End Sub
 
     Private Sub TxtF1Bulk_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles TxtF1Bulk.Leave
-        Dim iSearchString As Boolean = True
-
-        Dim s_SearchString As String = TxtF1Bulk.Text
-
         If TxtF1Bulk.Text = "" Then Exit Sub
-        Dim b_iFound As Boolean = IsNumeric(s_SearchString)
-        If b_iFound = iSearchString Then Exit Sub
+        If IsNumeric(TxtF1Bulk.Text) Then Exit Sub
 
         MsgBox("Please use numbers only...", MsgBoxStyle.Critical, "ERROR")
         TxtF1Bulk.Text = ""
     End Sub
 
     Private Sub TxtF1Lf_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles TxtF1Lf.Leave
-        Dim iSearchString As Boolean = True
-
-        Dim s_SearchString As String = TxtF1Lf.Text
-
         If TxtF1Lf.Text = "" Then Exit Sub
-        Dim b_iFound As Boolean = IsNumeric(s_SearchString)
-        If b_iFound = iSearchString Then Exit Sub
+        If IsNumeric(TxtF1Lf.Text) Then Exit Sub
 
         MsgBox("Please use numbers only...", MsgBoxStyle.Critical, "ERROR")
         TxtF1Lf.Text = ""
