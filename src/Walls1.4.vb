@@ -166,11 +166,6 @@ Partial Public Class Walls1
     ''' this rule for their own box.
     ''' </summary>
     Private Sub TxtW1Lf_Leave(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TxtW1Lf.Leave
-        Dim Bigcheck As Boolean = True
-        Dim xTemp As String
-
-        xTemp = Me.TxtW1Lf.Text
-
         ' Empty text passes without a message; only non-empty, non-numeric text is rejected.
         If Me.TxtW1Lf.Text = "" Then
             Exit Sub
@@ -178,8 +173,7 @@ Partial Public Class Walls1
         ' IsNumeric accepts more than plain digits: surrounding spaces, the current culture's
         ' separators and &H hex all pass. Any code that later reads this box has to parse the same
         ' forms. Text that is only spaces is not "" and fails here, so it gets cleared.
-        Dim chk As Boolean = IsNumeric(xTemp)
-        If chk = Bigcheck Then
+        If IsNumeric(Me.TxtW1Lf.Text) Then
             Exit Sub
         Else
             MsgBox("Please use numbers only...", MsgBoxStyle.Critical, "ERROR")
@@ -195,16 +189,10 @@ Partial Public Class Walls1
     ''' Same check as TxtW1Lf_Leave, for the wall 1 HBar box.
     ''' </summary>
     Private Sub TxtW1HBar_Leave(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TxtW1HBar.Leave
-        Dim Bigcheck As Boolean = True
-        Dim xTemp As String
-
-        xTemp = Me.TxtW1HBar.Text
-
         If Me.TxtW1HBar.Text = "" Then
             Exit Sub
         Else : End If
-        Dim chk As Boolean = IsNumeric(xTemp)
-        If chk = Bigcheck Then
+        If IsNumeric(Me.TxtW1HBar.Text) Then
             Exit Sub
         Else
             MsgBox("Please use numbers only...", MsgBoxStyle.Critical, "ERROR")
@@ -218,16 +206,10 @@ Partial Public Class Walls1
     ''' Same check as TxtW1Lf_Leave, for the wall 1 Wind box.
     ''' </summary>
     Private Sub TxtW1Wind_Leave(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TxtW1Wind.Leave
-        Dim Bigcheck As Boolean = True
-        Dim xTemp As String
-
-        xTemp = Me.TxtW1Wind.Text
-
         If Me.TxtW1Wind.Text = "" Then
             Exit Sub
         Else : End If
-        Dim chk As Boolean = IsNumeric(xTemp)
-        If chk = Bigcheck Then
+        If IsNumeric(Me.TxtW1Wind.Text) Then
             Exit Sub
         Else
             MsgBox("Please use numbers only...", MsgBoxStyle.Critical, "ERROR")
@@ -241,16 +223,10 @@ Partial Public Class Walls1
     ''' Same check as TxtW1Lf_Leave, for wall 2.
     ''' </summary>
     Private Sub TxtW2HBar_Leave(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TxtW2HBar.Leave
-        Dim Bigcheck As Boolean = True
-        Dim xTemp As String
-
-        xTemp = Me.TxtW2HBar.Text
-
         If Me.TxtW2HBar.Text = "" Then
             Exit Sub
         Else : End If
-        Dim chk As Boolean = IsNumeric(xTemp)
-        If chk = Bigcheck Then
+        If IsNumeric(Me.TxtW2HBar.Text) Then
             Exit Sub
         Else
             MsgBox("Please use numbers only...", MsgBoxStyle.Critical, "ERROR")
@@ -264,16 +240,10 @@ Partial Public Class Walls1
     ''' Same check as TxtW1Lf_Leave, for wall 2.
     ''' </summary>
     Private Sub TxtW2Wind_Leave(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TxtW2Wind.Leave
-        Dim Bigcheck As Boolean = True
-        Dim xTemp As String
-
-        xTemp = Me.TxtW2Wind.Text
-
         If Me.TxtW2Wind.Text = "" Then
             Exit Sub
         Else : End If
-        Dim chk As Boolean = IsNumeric(xTemp)
-        If chk = Bigcheck Then
+        If IsNumeric(Me.TxtW2Wind.Text) Then
             Exit Sub
         Else
             MsgBox("Please use numbers only...", MsgBoxStyle.Critical, "ERROR")
@@ -287,16 +257,10 @@ Partial Public Class Walls1
     ''' Same check as TxtW1Lf_Leave, for wall 2.
     ''' </summary>
     Private Sub TxtW2Lf_Leave(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TxtW2Lf.Leave
-        Dim Bigcheck As Boolean = True
-        Dim xTemp As String
-
-        xTemp = Me.TxtW2Lf.Text
-
         If Me.TxtW2Lf.Text = "" Then
             Exit Sub
         Else : End If
-        Dim chk As Boolean = IsNumeric(xTemp)
-        If chk = Bigcheck Then
+        If IsNumeric(Me.TxtW2Lf.Text) Then
             Exit Sub
         Else
             MsgBox("Please use numbers only...", MsgBoxStyle.Critical, "ERROR")
@@ -310,16 +274,10 @@ Partial Public Class Walls1
     ''' Same check as TxtW1Lf_Leave, for wall 3.
     ''' </summary>
     Private Sub TxtW3HBar_Leave(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TxtW3HBar.Leave
-        Dim Bigcheck As Boolean = True
-        Dim xTemp As String
-
-        xTemp = Me.TxtW3HBar.Text
-
         If Me.TxtW3HBar.Text = "" Then
             Exit Sub
         Else : End If
-        Dim chk As Boolean = IsNumeric(xTemp)
-        If chk = Bigcheck Then
+        If IsNumeric(Me.TxtW3HBar.Text) Then
             Exit Sub
         Else
             MsgBox("Please use numbers only...", MsgBoxStyle.Critical, "ERROR")
@@ -330,16 +288,10 @@ Partial Public Class Walls1
     End Sub
 
     Private Sub TxtW3Wind_Leave(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TxtW3Wind.Leave
-        Dim Bigcheck As Boolean = True
-        Dim xTemp As String
-
-        xTemp = Me.TxtW3Wind.Text
-
         If Me.TxtW3Wind.Text = "" Then
             Exit Sub
         Else : End If
-        Dim chk As Boolean = IsNumeric(xTemp)
-        If chk = Bigcheck Then
+        If IsNumeric(Me.TxtW3Wind.Text) Then
             Exit Sub
         Else
             MsgBox("Please use numbers only...", MsgBoxStyle.Critical, "ERROR")
@@ -350,16 +302,10 @@ Partial Public Class Walls1
     End Sub
 
     Private Sub TxtW3Lf_Leave(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TxtW3Lf.Leave
-        Dim Bigcheck As Boolean = True
-        Dim xTemp As String
-
-        xTemp = Me.TxtW3Lf.Text
-
         If Me.TxtW3Lf.Text = "" Then
             Exit Sub
         Else : End If
-        Dim chk As Boolean = IsNumeric(xTemp)
-        If chk = Bigcheck Then
+        If IsNumeric(Me.TxtW3Lf.Text) Then
             Exit Sub
         Else
             MsgBox("Please use numbers only...", MsgBoxStyle.Critical, "ERROR")
@@ -373,16 +319,10 @@ Partial Public Class Walls1
     ''' Same check as TxtW1Lf_Leave, for wall 4.
     ''' </summary>
     Private Sub TxtW4HBar_Leave(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TxtW4HBar.Leave
-        Dim Bigcheck As Boolean = True
-        Dim xTemp As String
-
-        xTemp = Me.TxtW4HBar.Text
-
         If Me.TxtW4HBar.Text = "" Then
             Exit Sub
         Else : End If
-        Dim chk As Boolean = IsNumeric(xTemp)
-        If chk = Bigcheck Then
+        If IsNumeric(Me.TxtW4HBar.Text) Then
             Exit Sub
         Else
             MsgBox("Please use numbers only...", MsgBoxStyle.Critical, "ERROR")
@@ -393,16 +333,10 @@ Partial Public Class Walls1
     End Sub
 
     Private Sub TxtW4Wind_Leave(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TxtW4Wind.Leave
-        Dim Bigcheck As Boolean = True
-        Dim xTemp As String
-
-        xTemp = Me.TxtW4Wind.Text
-
         If Me.TxtW4Wind.Text = "" Then
             Exit Sub
         Else : End If
-        Dim chk As Boolean = IsNumeric(xTemp)
-        If chk = Bigcheck Then
+        If IsNumeric(Me.TxtW4Wind.Text) Then
             Exit Sub
         Else
             MsgBox("Please use numbers only...", MsgBoxStyle.Critical, "ERROR")
@@ -413,16 +347,10 @@ Partial Public Class Walls1
     End Sub
 
     Private Sub TxtW4Lf_Leave(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TxtW4Lf.Leave
-        Dim Bigcheck As Boolean = True
-        Dim xTemp As String
-
-        xTemp = Me.TxtW4Lf.Text
-
         If Me.TxtW4Lf.Text = "" Then
             Exit Sub
         Else : End If
-        Dim chk As Boolean = IsNumeric(xTemp)
-        If chk = Bigcheck Then
+        If IsNumeric(Me.TxtW4Lf.Text) Then
             Exit Sub
         Else
             MsgBox("Please use numbers only...", MsgBoxStyle.Critical, "ERROR")
@@ -436,16 +364,10 @@ Partial Public Class Walls1
     ''' Same check as TxtW1Lf_Leave, for wall 5.
     ''' </summary>
     Private Sub TxtW5HBar_Leave(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TxtW5HBar.Leave
-        Dim Bigcheck As Boolean = True
-        Dim xTemp As String
-
-        xTemp = Me.TxtW5HBar.Text
-
         If Me.TxtW5HBar.Text = "" Then
             Exit Sub
         Else : End If
-        Dim chk As Boolean = IsNumeric(xTemp)
-        If chk = Bigcheck Then
+        If IsNumeric(Me.TxtW5HBar.Text) Then
             Exit Sub
         Else
             MsgBox("Please use numbers only...", MsgBoxStyle.Critical, "ERROR")
@@ -456,16 +378,10 @@ Partial Public Class Walls1
     End Sub
 
     Private Sub TxtW5Wind_Leave(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TxtW5Wind.Leave
-        Dim Bigcheck As Boolean = True
-        Dim xTemp As String
-
-        xTemp = Me.TxtW5Wind.Text
-
         If Me.TxtW5Wind.Text = "" Then
             Exit Sub
         Else : End If
-        Dim chk As Boolean = IsNumeric(xTemp)
-        If chk = Bigcheck Then
+        If IsNumeric(Me.TxtW5Wind.Text) Then
             Exit Sub
         Else
             MsgBox("Please use numbers only...", MsgBoxStyle.Critical, "ERROR")
@@ -476,16 +392,10 @@ Partial Public Class Walls1
     End Sub
 
     Private Sub TxtW5Lf_Leave(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TxtW5Lf.Leave
-        Dim Bigcheck As Boolean = True
-        Dim xTemp As String
-
-        xTemp = Me.TxtW5Lf.Text
-
         If Me.TxtW5Lf.Text = "" Then
             Exit Sub
         Else : End If
-        Dim chk As Boolean = IsNumeric(xTemp)
-        If chk = Bigcheck Then
+        If IsNumeric(Me.TxtW5Lf.Text) Then
             Exit Sub
         Else
             MsgBox("Please use numbers only...", MsgBoxStyle.Critical, "ERROR")
@@ -497,8 +407,7 @@ Partial Public Class Walls1
 
     Private Sub CB2Insul_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CB2Insul.Click
         'this subroutine checks to make sure only one edge insul is checked
-        Dim Flag As Boolean = True
-        If Me.CB4Insul.Checked = Flag Then
+        If Me.CB4Insul.Checked Then
             ' Setting Checked in code does not raise Click, so this never sets off CB4Insul_Click
             ' in turn. Both boxes can still end up unchecked.
             Me.CB4Insul.Checked = False
@@ -507,8 +416,7 @@ Partial Public Class Walls1
 
     Private Sub CB4Insul_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CB4Insul.Click
         'this subroutine checks to make sure only one edge insul is checked
-        Dim Flag As Boolean = True
-        If Me.CB2Insul.Checked = Flag Then
+        If Me.CB2Insul.Checked Then
             Me.CB2Insul.Checked = False
         End If
     End Sub
