@@ -258,20 +258,15 @@ Partial Public Class Slab
 
 
     Private Sub TxtS1SF_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles TxtS1SF.Leave
-        Dim Num As Boolean = True
-        Dim NumCheck As Boolean
-        Dim X As String = TxtS1SF.Text
-
         ' A blank box is allowed. A non-numeric entry is blanked after the message, and the blank
         ' then passes on the next Leave.
         If TxtS1SF.Text = "" Then
             Exit Sub
         End If
 
-        ' Num is always True, so this is only a test of IsNumeric. There is no range check here:
-        ' negative and decimal values such as "-3" or "2.75" are accepted as typed.
-        NumCheck = IsNumeric(X)
-        If NumCheck = Num Then
+        ' There is no range check here: negative and decimal values such as "-3" or "2.75" are
+        ' accepted as typed.
+        If IsNumeric(TxtS1SF.Text) Then
             Exit Sub
         Else
             MsgBox("Please use numbers only...", MsgBoxStyle.Critical, "ERROR")
@@ -281,16 +276,11 @@ Partial Public Class Slab
     End Sub
 
     Private Sub TxtS1Waste_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles TxtS1Waste.Leave
-        Dim Num As Boolean = True
-        Dim NumCheck As Boolean
-        Dim X As String = TxtS1Waste.Text
-
         If TxtS1Waste.Text = "" Then
             Exit Sub
         End If
 
-        NumCheck = IsNumeric(X)
-        If NumCheck = Num Then
+        If IsNumeric(TxtS1Waste.Text) Then
             Exit Sub
         Else
             MsgBox("Please use numbers only...", MsgBoxStyle.Critical, "ERROR")
@@ -300,16 +290,11 @@ Partial Public Class Slab
     End Sub
 
     Private Sub TxtS2Waste_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles TxtS2Waste.Leave
-        Dim Num As Boolean = True
-        Dim NumCheck As Boolean
-        Dim X As String = TxtS2Waste.Text
-
         If TxtS2Waste.Text = "" Then
             Exit Sub
         End If
 
-        NumCheck = IsNumeric(X)
-        If NumCheck = Num Then
+        If IsNumeric(TxtS2Waste.Text) Then
             Exit Sub
         Else
             MsgBox("Please use numbers only...", MsgBoxStyle.Critical, "ERROR")
@@ -319,16 +304,11 @@ Partial Public Class Slab
     End Sub
 
     Private Sub TxtS2SF_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles TxtS2SF.Leave
-        Dim Num As Boolean = True
-        Dim NumCheck As Boolean
-        Dim X As String = TxtS2SF.Text
-
         If TxtS2SF.Text = "" Then
             Exit Sub
         End If
 
-        NumCheck = IsNumeric(X)
-        If NumCheck = Num Then
+        If IsNumeric(TxtS2SF.Text) Then
             Exit Sub
         Else
             MsgBox("Please use numbers only...", MsgBoxStyle.Critical, "ERROR")
@@ -338,16 +318,11 @@ Partial Public Class Slab
     End Sub
 
     Private Sub TxtS3Waste_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles TxtS3Waste.Leave
-        Dim Num As Boolean = True
-        Dim NumCheck As Boolean
-        Dim X As String = TxtS3Waste.Text
-
         If TxtS3Waste.Text = "" Then
             Exit Sub
         End If
 
-        NumCheck = IsNumeric(X)
-        If NumCheck = Num Then
+        If IsNumeric(TxtS3Waste.Text) Then
             Exit Sub
         Else
             MsgBox("Please use numbers only...", MsgBoxStyle.Critical, "ERROR")
@@ -357,16 +332,11 @@ Partial Public Class Slab
     End Sub
 
     Private Sub TxtS3SF_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles TxtS3SF.Leave
-        Dim Num As Boolean = True
-        Dim NumCheck As Boolean
-        Dim X As String = TxtS3SF.Text
-
         If TxtS3SF.Text = "" Then
             Exit Sub
         End If
 
-        NumCheck = IsNumeric(X)
-        If NumCheck = Num Then
+        If IsNumeric(TxtS3SF.Text) Then
             Exit Sub
         Else
             MsgBox("Please use numbers only...", MsgBoxStyle.Critical, "ERROR")
@@ -376,16 +346,11 @@ Partial Public Class Slab
     End Sub
 
     Private Sub TxtPSF_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles TxtPSF.Leave
-        Dim Num As Boolean = True
-        Dim NumCheck As Boolean
-        Dim X As String = TxtPSF.Text
-
         If TxtPSF.Text = "" Then
             Exit Sub
         End If
 
-        NumCheck = IsNumeric(X)
-        If NumCheck = Num Then
+        If IsNumeric(TxtPSF.Text) Then
             Exit Sub
         Else
             MsgBox("Please use numbers only...", MsgBoxStyle.Critical, "ERROR")
@@ -395,16 +360,11 @@ Partial Public Class Slab
     End Sub
 
     Private Sub TxtPW_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles TxtPW.Leave
-        Dim Num As Boolean = True
-        Dim NumCheck As Boolean
-        Dim X As String = TxtPW.Text
-
         If TxtPW.Text = "" Then
             Exit Sub
         End If
 
-        NumCheck = IsNumeric(X)
-        If NumCheck = Num Then
+        If IsNumeric(TxtPW.Text) Then
             Exit Sub
         Else
             MsgBox("Please use numbers only...", MsgBoxStyle.Critical, "ERROR")
@@ -414,16 +374,11 @@ Partial Public Class Slab
     End Sub
 
     Private Sub TxtWWaste_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles TxtWWaste.Leave
-        Dim Num As Boolean = True
-        Dim NumCheck As Boolean
-        Dim X As String = TxtWWaste.Text
-
         If TxtWWaste.Text = "" Then
             Exit Sub
         End If
 
-        NumCheck = IsNumeric(X)
-        If NumCheck = Num Then
+        If IsNumeric(TxtWWaste.Text) Then
             Exit Sub
         Else
             MsgBox("Please use numbers only...", MsgBoxStyle.Critical, "ERROR")
@@ -433,16 +388,11 @@ Partial Public Class Slab
     End Sub
 
     Private Sub TxtWSF_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles TxtWSF.Leave
-        Dim Num As Boolean = True
-        Dim NumCheck As Boolean
-        Dim X As String = TxtWSF.Text
-
         If TxtWSF.Text = "" Then
             Exit Sub
         End If
 
-        NumCheck = IsNumeric(X)
-        If NumCheck = Num Then
+        If IsNumeric(TxtWSF.Text) Then
             Exit Sub
         Else
             MsgBox("Please use numbers only...", MsgBoxStyle.Critical, "ERROR")
@@ -456,16 +406,11 @@ Partial Public Class Slab
     ''' beside these entries are not checked on leave.
     ''' </summary>
     Private Sub TxtBTDepth_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles TxtBTDepth.Leave
-        Dim Num As Boolean = True
-        Dim NumCheck As Boolean
-        Dim X As String = TxtBTDepth.Text
-
         If TxtBTDepth.Text = "" Then
             Exit Sub
         End If
 
-        NumCheck = IsNumeric(X)
-        If NumCheck = Num Then
+        If IsNumeric(TxtBTDepth.Text) Then
             Exit Sub
         Else
             MsgBox("Please use numbers only...", MsgBoxStyle.Critical, "ERROR")
@@ -475,16 +420,11 @@ Partial Public Class Slab
     End Sub
 
     Private Sub TxtBT2Depth_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles TxtBT2Depth.Leave
-        Dim Num As Boolean = True
-        Dim NumCheck As Boolean
-        Dim X As String = TxtBT2Depth.Text
-
         If TxtBT2Depth.Text = "" Then
             Exit Sub
         End If
 
-        NumCheck = IsNumeric(X)
-        If NumCheck = Num Then
+        If IsNumeric(TxtBT2Depth.Text) Then
             Exit Sub
         Else
             MsgBox("Please use numbers only...", MsgBoxStyle.Critical, "ERROR")
@@ -497,16 +437,11 @@ Partial Public Class Slab
     ''' Same number-only rule, with no range, as the area and waste boxes.
     ''' </summary>
     Private Sub TxtS1HLF_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles TxtS1HLF.Leave
-        Dim Num As Boolean = True
-        Dim NumCheck As Boolean
-        Dim X As String = TxtS1HLF.Text
-
         If TxtS1HLF.Text = "" Then
             Exit Sub
         End If
 
-        NumCheck = IsNumeric(X)
-        If NumCheck = Num Then
+        If IsNumeric(TxtS1HLF.Text) Then
             Exit Sub
         Else
             MsgBox("Please use numbers only...", MsgBoxStyle.Critical, "ERROR")
@@ -516,16 +451,11 @@ Partial Public Class Slab
     End Sub
 
     Private Sub TxtS2HLF_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles TxtS2HLF.Leave
-        Dim Num As Boolean = True
-        Dim NumCheck As Boolean
-        Dim X As String = TxtS2HLF.Text
-
         If TxtS2HLF.Text = "" Then
             Exit Sub
         End If
 
-        NumCheck = IsNumeric(X)
-        If NumCheck = Num Then
+        If IsNumeric(TxtS2HLF.Text) Then
             Exit Sub
         Else
             MsgBox("Please use numbers only...", MsgBoxStyle.Critical, "ERROR")
@@ -535,16 +465,11 @@ Partial Public Class Slab
     End Sub
 
     Private Sub Txts3HLF_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles Txts3HLF.Leave
-        Dim Num As Boolean = True
-        Dim NumCheck As Boolean
-        Dim X As String = Txts3HLF.Text
-
         If Txts3HLF.Text = "" Then
             Exit Sub
         End If
 
-        NumCheck = IsNumeric(X)
-        If NumCheck = Num Then
+        If IsNumeric(Txts3HLF.Text) Then
             Exit Sub
         Else
             MsgBox("Please use numbers only...", MsgBoxStyle.Critical, "ERROR")
@@ -557,16 +482,11 @@ Partial Public Class Slab
     ''' Same number-only rule, with no range, as the area and waste boxes.
     ''' </summary>
     Private Sub TxtS1HBar_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles TxtS1HBar.Leave
-        Dim Num As Boolean = True
-        Dim NumCheck As Boolean
-        Dim X As String = TxtS1HBar.Text
-
         If TxtS1HBar.Text = "" Then
             Exit Sub
         End If
 
-        NumCheck = IsNumeric(X)
-        If NumCheck = Num Then
+        If IsNumeric(TxtS1HBar.Text) Then
             Exit Sub
         Else
             MsgBox("Please use numbers only...", MsgBoxStyle.Critical, "ERROR")
@@ -576,16 +496,11 @@ Partial Public Class Slab
     End Sub
 
     Private Sub TxtS2HBar_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles TxtS2HBar.Leave
-        Dim Num As Boolean = True
-        Dim NumCheck As Boolean
-        Dim X As String = TxtS2HBar.Text
-
         If TxtS2HBar.Text = "" Then
             Exit Sub
         End If
 
-        NumCheck = IsNumeric(X)
-        If NumCheck = Num Then
+        If IsNumeric(TxtS2HBar.Text) Then
             Exit Sub
         Else
             MsgBox("Please use numbers only...", MsgBoxStyle.Critical, "ERROR")
@@ -595,16 +510,11 @@ Partial Public Class Slab
     End Sub
 
     Private Sub TxtS3HBar_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles TxtS3HBar.Leave
-        Dim Num As Boolean = True
-        Dim NumCheck As Boolean
-        Dim X As String = TxtS3HBar.Text
-
         If TxtS3HBar.Text = "" Then
             Exit Sub
         End If
 
-        NumCheck = IsNumeric(X)
-        If NumCheck = Num Then
+        If IsNumeric(TxtS3HBar.Text) Then
             Exit Sub
         Else
             MsgBox("Please use numbers only...", MsgBoxStyle.Critical, "ERROR")
