@@ -124,18 +124,16 @@ Partial Public Class walls2
     End Sub
 
     Private Sub TxtW6Lf_Leave(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TxtW6Lf.Leave
-        Dim blnIsNumeric As Boolean = True
-        Dim strConvert As String = TxtW6Lf.Text
+        Dim blnIsNumeric As Boolean
         ' An empty box is accepted and left as is, so a wall section can be left blank.
         If TxtW6Lf.Text = "" Then
-            blnIsNumeric = True
             Exit Sub
         Else
             ' IsNumeric follows the current culture, so entries with group separators or a
             ' currency sign can pass.
-            blnIsNumeric = IsNumeric(strConvert)
+            blnIsNumeric = IsNumeric(TxtW6Lf.Text)
         End If
-        If blnIsNumeric = True Then
+        If blnIsNumeric Then
         Else
             ' The bad entry is wiped rather than corrected, and focus still moves on.
             MsgBox("Please use numbers only...", MsgBoxStyle.Critical, "ERROR")
@@ -143,120 +141,104 @@ Partial Public Class walls2
         End If
     End Sub
     Private Sub TxtW6HBar_Leave(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TxtW6HBar.Leave
-        Dim blnIsNumeric As Boolean = True
-        Dim strConvert As String = TxtW6HBar.Text
+        Dim blnIsNumeric As Boolean
         If TxtW6HBar.Text = "" Then
-            blnIsNumeric = True
             Exit Sub
         Else
-            blnIsNumeric = IsNumeric(strConvert)
+            blnIsNumeric = IsNumeric(TxtW6HBar.Text)
         End If
-        If blnIsNumeric = True Then
+        If blnIsNumeric Then
         Else
             MsgBox("Please use numbers only...", MsgBoxStyle.Critical, "ERROR")
             TxtW6HBar.Text = ""
         End If
     End Sub
     Private Sub TxtW6Wind_Leave(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TxtW6Wind.Leave
-        Dim blnIsNumeric As Boolean = True
-        Dim strConvert As String = TxtW6Wind.Text
+        Dim blnIsNumeric As Boolean
         If TxtW6Wind.Text = "" Then
-            blnIsNumeric = True
             Exit Sub
         Else
-            blnIsNumeric = IsNumeric(strConvert)
+            blnIsNumeric = IsNumeric(TxtW6Wind.Text)
         End If
-        If blnIsNumeric = True Then
+        If blnIsNumeric Then
         Else
             MsgBox("Please use numbers only...", MsgBoxStyle.Critical, "ERROR")
             TxtW6Wind.Text = ""
         End If
     End Sub
     Private Sub TxtW7HBar_Leave(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TxtW7HBar.Leave
-        Dim blnIsNumeric As Boolean = True
-        Dim strConvert As String = TxtW7HBar.Text
+        Dim blnIsNumeric As Boolean
         If TxtW7HBar.Text = "" Then
-            blnIsNumeric = True
             Exit Sub
         Else
-            blnIsNumeric = IsNumeric(strConvert)
+            blnIsNumeric = IsNumeric(TxtW7HBar.Text)
         End If
-        If blnIsNumeric = True Then
+        If blnIsNumeric Then
         Else
             MsgBox("Please use numbers only...", MsgBoxStyle.Critical, "ERROR")
             TxtW7HBar.Text = ""
         End If
     End Sub
     Private Sub TxtW7Wind_Leave(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TxtW7Wind.Leave
-        Dim blnIsNumeric As Boolean = True
-        Dim strConvert As String = TxtW7Wind.Text
+        Dim blnIsNumeric As Boolean
         If TxtW7Wind.Text = "" Then
-            blnIsNumeric = True
             Exit Sub
         Else
-            blnIsNumeric = IsNumeric(strConvert)
+            blnIsNumeric = IsNumeric(TxtW7Wind.Text)
         End If
-        If blnIsNumeric = True Then
+        If blnIsNumeric Then
         Else
             MsgBox("Please use numbers only...", MsgBoxStyle.Critical, "ERROR")
             TxtW7Wind.Text = ""
         End If
     End Sub
     Private Sub TxtW7Lf_Leave(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TxtW7Lf.Leave
-        Dim blnIsNumeric As Boolean = True
-        Dim strConvert As String = TxtW7Lf.Text
+        Dim blnIsNumeric As Boolean
         If TxtW7Lf.Text = "" Then
-            blnIsNumeric = True
             Exit Sub
         Else
-            blnIsNumeric = IsNumeric(strConvert)
+            blnIsNumeric = IsNumeric(TxtW7Lf.Text)
         End If
-        If blnIsNumeric = True Then
+        If blnIsNumeric Then
         Else
             MsgBox("Please use numbers only...", MsgBoxStyle.Critical, "ERROR")
             TxtW7Lf.Text = ""
         End If
     End Sub
     Private Sub TxtW8HBar_Leave(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TxtW8HBar.Leave
-        Dim blnIsNumeric As Boolean = True
-        Dim strConvert As String = TxtW8HBar.Text
+        Dim blnIsNumeric As Boolean
         If TxtW8HBar.Text = "" Then
-            blnIsNumeric = True
             Exit Sub
         Else
-            blnIsNumeric = IsNumeric(strConvert)
+            blnIsNumeric = IsNumeric(TxtW8HBar.Text)
         End If
-        If blnIsNumeric = True Then
+        If blnIsNumeric Then
         Else
             MsgBox("Please use numbers only...", MsgBoxStyle.Critical, "ERROR")
             TxtW8HBar.Text = ""
         End If
     End Sub
     Private Sub TxtW8Wind_Leave(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TxtW8Wind.Leave
-        Dim blnIsNumeric As Boolean = True
-        Dim strConvert As String = TxtW8Wind.Text
+        Dim blnIsNumeric As Boolean
         If TxtW8Wind.Text = "" Then
-            blnIsNumeric = True
             Exit Sub
         Else
-            blnIsNumeric = IsNumeric(strConvert)
+            blnIsNumeric = IsNumeric(TxtW8Wind.Text)
         End If
-        If blnIsNumeric = True Then
+        If blnIsNumeric Then
         Else
             MsgBox("Please use numbers only...", MsgBoxStyle.Critical, "ERROR")
             TxtW8Wind.Text = ""
         End If
     End Sub
     Private Sub TxtW8Lf_Leave(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TxtW8Lf.Leave
-        Dim blnIsNumeric As Boolean = True
-        Dim strConvert As String = TxtW8Lf.Text
+        Dim blnIsNumeric As Boolean
         If TxtW8Lf.Text = "" Then
-            blnIsNumeric = True
             Exit Sub
         Else
-            blnIsNumeric = IsNumeric(strConvert)
+            blnIsNumeric = IsNumeric(TxtW8Lf.Text)
         End If
-        If blnIsNumeric = True Then
+        If blnIsNumeric Then
         Else
             MsgBox("Please use numbers only...", MsgBoxStyle.Critical, "ERROR")
             TxtW8Lf.Text = ""
