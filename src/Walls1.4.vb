@@ -137,9 +137,9 @@ Partial Public Class Walls1
         Me.TextBox2.Text = ""
         Me.TxtW1Wind2.Text = ""
         Me.TxtW2Wind2.Text = ""
-        Me.TxtW3Wind3.Text = ""
-        Me.TxtW4Wind4.Text = ""
-        Me.TxtW5Wind5.Text = ""
+        Me.TxtW3Wind2.Text = ""
+        Me.TxtW4Wind2.Text = ""
+        Me.TxtW5Wind2.Text = ""
         Me.CBW1Insul.Checked = False
         Me.CbW2Insul.Checked = False
         Me.CbW3Insul.Checked = False

@@ -54,7 +54,7 @@ Partial Public Class Walls1
         Me.Label18.Text = "Size"
         Me.Label18.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
         Me.GroupBox6.CausesValidation = False
-        Me.GroupBox6.Controls.AddRange(New System.Windows.Forms.Control() {Me.CBW5Drain, Me.CBW5Insul, Me.Label37, Me.TxtW5Wind5, Me.TxtW5TC, Me.CbW5Shoe, Me.CboW5BarSize, Me.CboW5Size, Me.CbW5Stack, Me.CboW5VBar, Me.Label31, Me.Label32, Me.Label33, Me.TxtW5HBar, Me.Label34, Me.TxtW5Wind, Me.Label35, Me.TxtW5Lf, Me.Label36})
+        Me.GroupBox6.Controls.AddRange(New System.Windows.Forms.Control() {Me.CBW5Drain, Me.CBW5Insul, Me.Label37, Me.TxtW5Wind2, Me.TxtW5TC, Me.CbW5Shoe, Me.CboW5BarSize, Me.CboW5Size, Me.CbW5Stack, Me.CboW5VBar, Me.Label31, Me.Label32, Me.Label33, Me.TxtW5HBar, Me.Label34, Me.TxtW5Wind, Me.Label35, Me.TxtW5Lf, Me.Label36})
         Me.GroupBox6.Location = New System.Drawing.Point(232, 320)
         Me.GroupBox6.Name = "GroupBox6"
         Me.GroupBox6.Size = New System.Drawing.Size(222, 312)

@@ -121,7 +121,7 @@ Partial Public Class Walls1
         Me.Label6.Text = "Size"
         Me.Label6.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
         Me.GroupBox2.CausesValidation = False
-        Me.GroupBox2.Controls.AddRange(New System.Windows.Forms.Control() {Me.CBW3Drain, Me.CbW3Insul, Me.Label29, Me.TxtW3Wind3, Me.TxtW3TC, Me.CbW3Shoe, Me.CboW3BarSize, Me.CboW3Size, Me.CbW3Stack, Me.CboW3VBar, Me.Label7, Me.Label8, Me.Label9, Me.TxtW3HBar, Me.Label10, Me.TxtW3Wind, Me.Label11, Me.TxtW3Lf, Me.Label12})
+        Me.GroupBox2.Controls.AddRange(New System.Windows.Forms.Control() {Me.CBW3Drain, Me.CbW3Insul, Me.Label29, Me.TxtW3Wind2, Me.TxtW3TC, Me.CbW3Shoe, Me.CboW3BarSize, Me.CboW3Size, Me.CbW3Stack, Me.CboW3VBar, Me.Label7, Me.Label8, Me.Label9, Me.TxtW3HBar, Me.Label10, Me.TxtW3Wind, Me.Label11, Me.TxtW3Lf, Me.Label12})
         Me.GroupBox2.Location = New System.Drawing.Point(456, 0)
         Me.GroupBox2.Name = "GroupBox2"
         Me.GroupBox2.Size = New System.Drawing.Size(222, 312)
@@ -178,7 +178,7 @@ Partial Public Class Walls1
         Me.Label12.Text = "Size"
         Me.Label12.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
         Me.GroupBox3.CausesValidation = False
-        Me.GroupBox3.Controls.AddRange(New System.Windows.Forms.Control() {Me.CBW4Drain, Me.CBW4Insul, Me.Label30, Me.TxtW4Wind4, Me.TxtW4TC, Me.CbW4Shoe, Me.CboW4BarSize, Me.CboW4Size, Me.CbW4Stack, Me.CboW4VBar, Me.Label13, Me.Label14, Me.Label15, Me.TxtW4HBar, Me.Label16, Me.TxtW4Wind, Me.Label17, Me.TxtW4Lf, Me.Label18})
+        Me.GroupBox3.Controls.AddRange(New System.Windows.Forms.Control() {Me.CBW4Drain, Me.CBW4Insul, Me.Label30, Me.TxtW4Wind2, Me.TxtW4TC, Me.CbW4Shoe, Me.CboW4BarSize, Me.CboW4Size, Me.CbW4Stack, Me.CboW4VBar, Me.Label13, Me.Label14, Me.Label15, Me.TxtW4HBar, Me.Label16, Me.TxtW4Wind, Me.Label17, Me.TxtW4Lf, Me.Label18})
         Me.GroupBox3.Location = New System.Drawing.Point(8, 320)
         Me.GroupBox3.Name = "GroupBox3"
         Me.GroupBox3.Size = New System.Drawing.Size(222, 312)

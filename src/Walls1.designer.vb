@@ -18,10 +18,10 @@ Partial Class Walls1
     Friend WithEvents TxtW2Wind As System.Windows.Forms.TextBox
     Friend WithEvents CBW1Drain As System.Windows.Forms.CheckBox
     Friend WithEvents CBW1Insul As System.Windows.Forms.CheckBox
-    Friend WithEvents TxtW5Wind5 As System.Windows.Forms.TextBox
-    Friend WithEvents TxtW4Wind4 As System.Windows.Forms.TextBox
+    Friend WithEvents TxtW5Wind2 As System.Windows.Forms.TextBox
+    Friend WithEvents TxtW4Wind2 As System.Windows.Forms.TextBox
     Friend WithEvents TextBox1 As System.Windows.Forms.TextBox
-    Friend WithEvents TxtW3Wind3 As System.Windows.Forms.TextBox
+    Friend WithEvents TxtW3Wind2 As System.Windows.Forms.TextBox
     Friend WithEvents CBW2Drain As System.Windows.Forms.CheckBox
     Friend WithEvents TxtW2Wind2 As System.Windows.Forms.TextBox
     Friend WithEvents TxtW1Wind2 As System.Windows.Forms.TextBox

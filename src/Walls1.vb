@@ -134,35 +134,35 @@ Partial Public Class Walls1
         Me.TxtW2Wind2.Text = ""
         Me.ToolTip1.SetToolTip(Me.TxtW2Wind2, "Enter the number of windows size 2, in this wall section.")
         '
-        'TxtW3Wind3
+        'TxtW3Wind2
         '
-        Me.TxtW3Wind3.CausesValidation = False
-        Me.TxtW3Wind3.Location = New System.Drawing.Point(131, 109)
-        Me.TxtW3Wind3.Name = "TxtW3Wind3"
-        Me.TxtW3Wind3.Size = New System.Drawing.Size(57, 22)
-        Me.TxtW3Wind3.TabIndex = 41
-        Me.TxtW3Wind3.Text = ""
-        Me.ToolTip1.SetToolTip(Me.TxtW3Wind3, "Enter the number of windows size 2, in this wall section.")
+        Me.TxtW3Wind2.CausesValidation = False
+        Me.TxtW3Wind2.Location = New System.Drawing.Point(131, 109)
+        Me.TxtW3Wind2.Name = "TxtW3Wind2"
+        Me.TxtW3Wind2.Size = New System.Drawing.Size(57, 22)
+        Me.TxtW3Wind2.TabIndex = 41
+        Me.TxtW3Wind2.Text = ""
+        Me.ToolTip1.SetToolTip(Me.TxtW3Wind2, "Enter the number of windows size 2, in this wall section.")
         '
-        'TxtW4Wind4
+        'TxtW4Wind2
         '
-        Me.TxtW4Wind4.CausesValidation = False
-        Me.TxtW4Wind4.Location = New System.Drawing.Point(131, 107)
-        Me.TxtW4Wind4.Name = "TxtW4Wind4"
-        Me.TxtW4Wind4.Size = New System.Drawing.Size(57, 22)
-        Me.TxtW4Wind4.TabIndex = 41
-        Me.TxtW4Wind4.Text = ""
-        Me.ToolTip1.SetToolTip(Me.TxtW4Wind4, "Enter the number of windows size 2, in this wall section.")
+        Me.TxtW4Wind2.CausesValidation = False
+        Me.TxtW4Wind2.Location = New System.Drawing.Point(131, 107)
+        Me.TxtW4Wind2.Name = "TxtW4Wind2"
+        Me.TxtW4Wind2.Size = New System.Drawing.Size(57, 22)
+        Me.TxtW4Wind2.TabIndex = 41
+        Me.TxtW4Wind2.Text = ""
+        Me.ToolTip1.SetToolTip(Me.TxtW4Wind2, "Enter the number of windows size 2, in this wall section.")
         '
-        'TxtW5Wind5
+        'TxtW5Wind2
         '
-        Me.TxtW5Wind5.CausesValidation = False
-        Me.TxtW5Wind5.Location = New System.Drawing.Point(128, 105)
-        Me.TxtW5Wind5.Name = "TxtW5Wind5"
-        Me.TxtW5Wind5.Size = New System.Drawing.Size(58, 22)
-        Me.TxtW5Wind5.TabIndex = 41
-        Me.TxtW5Wind5.Text = ""
-        Me.ToolTip1.SetToolTip(Me.TxtW5Wind5, "Enter the number of windows size 2, in this wall section.")
+        Me.TxtW5Wind2.CausesValidation = False
+        Me.TxtW5Wind2.Location = New System.Drawing.Point(128, 105)
+        Me.TxtW5Wind2.Name = "TxtW5Wind2"
+        Me.TxtW5Wind2.Size = New System.Drawing.Size(58, 22)
+        Me.TxtW5Wind2.TabIndex = 41
+        Me.TxtW5Wind2.Text = ""
+        Me.ToolTip1.SetToolTip(Me.TxtW5Wind2, "Enter the number of windows size 2, in this wall section.")
         '
         'CBW1Drain
         '
