@@ -4,12 +4,6 @@ Partial Public Class Footing
     Inherits System.Windows.Forms.Form
 
 #Region " Windows Form Designer generated code "
-    ''' <summary>
-    ''' These fields are Friend, so any code in the same assembly can read or replace them. Because
-    ''' they are declared WithEvents, assigning a new object to one moves every handler bound by a
-    ''' Handles clause from the old object to the new one. Renaming a field means renaming each
-    ''' Handles clause that names it.
-    ''' </summary>
     Friend WithEvents OleDbInsertCommand1 As System.Data.OleDb.OleDbCommand
     Friend WithEvents CboF1Size As System.Windows.Forms.ComboBox
     Friend WithEvents OleDbUpdateCommand1 As System.Data.OleDb.OleDbCommand
@@ -56,10 +50,6 @@ Partial Public Class Footing
     Friend WithEvents GroupBox21 As System.Windows.Forms.GroupBox
 #End Region
 
-    ''' <summary>
-    ''' This field starts at 0 until assigned. Being Private, it can be changed only from within
-    ''' this class, including its other partial files.
-    ''' </summary>
     Private LeaveV1 As Integer
 
 End Class

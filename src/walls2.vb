@@ -1,9 +1,6 @@
 Partial Public Class walls2
     Inherits System.Windows.Forms.Form
 
-    ''' <summary>
-    ''' WithEvents lets Handles clauses attach event handlers to these fields.
-    ''' </summary>
     Friend WithEvents CBW8Stack As System.Windows.Forms.CheckBox
     Friend WithEvents Label2 As System.Windows.Forms.Label
     Friend WithEvents Label3 As System.Windows.Forms.Label
@@ -35,9 +32,6 @@ Partial Public Class walls2
     Friend WithEvents CboW8VBar As System.Windows.Forms.ComboBox
     Friend WithEvents CboW6Size As System.Windows.Forms.ComboBox
 
-    ''' <summary>
-    ''' Every control field stays Nothing until InitializeComponent has run.
-    ''' </summary>
     Sub New()
 
         'This call is required by the Windows Form Designer.
@@ -47,17 +41,11 @@ Partial Public Class walls2
 
     'Form overrides dispose to clean up the component list.
     Protected Overloads Overrides Sub Dispose(ByVal disposing As Boolean)
-        ' Managed components are released only on an explicit Dispose call, not from the
-        ' finalizer, where they may already have been collected.
         If disposing Then
-            ' components stays Nothing when the designer added nothing to the container, so it
-            ' must be checked first.
             If Not (components Is Nothing) Then
                 components.Dispose()
             End If
         End If
-        ' Base disposal runs last on both paths, after the components that may still depend on the
-        ' form.
         MyBase.Dispose(disposing)
     End Sub
 
