@@ -45,7 +45,7 @@ Partial Class Slab
         Me.CboS3HBarSize = New System.Windows.Forms.ComboBox()
         Me.Label34 = New System.Windows.Forms.Label()
         Me.TxtS3HBar = New System.Windows.Forms.TextBox()
-        Me.Txts3HLF = New System.Windows.Forms.TextBox()
+        Me.TxtS3HLF = New System.Windows.Forms.TextBox()
         Me.Label28 = New System.Windows.Forms.Label()
         Me.Label29 = New System.Windows.Forms.Label()
         Me.CboS3Haunch = New System.Windows.Forms.ComboBox()
@@ -428,7 +428,7 @@ Partial Class Slab
         '
         'GroupBox3
         '
-        Me.GroupBox3.Controls.AddRange(New System.Windows.Forms.Control() {Me.Label35, Me.CboS3HBarSize, Me.Label34, Me.TxtS3HBar, Me.Txts3HLF, Me.Label28, Me.Label29, Me.CboS3Haunch, Me.TxtS3TCY, Me.TxtS3Waste, Me.TxtS3T, Me.TxtS3SF, Me.Label7, Me.Label8, Me.Label9})
+        Me.GroupBox3.Controls.AddRange(New System.Windows.Forms.Control() {Me.Label35, Me.CboS3HBarSize, Me.Label34, Me.TxtS3HBar, Me.TxtS3HLF, Me.Label28, Me.Label29, Me.CboS3Haunch, Me.TxtS3TCY, Me.TxtS3Waste, Me.TxtS3T, Me.TxtS3SF, Me.Label7, Me.Label8, Me.Label9})
         Me.GroupBox3.Location = New System.Drawing.Point(442, 15)
         Me.GroupBox3.Name = "GroupBox3"
         Me.GroupBox3.Size = New System.Drawing.Size(206, 257)
@@ -468,13 +468,13 @@ Partial Class Slab
         Me.TxtS3HBar.TabIndex = 19
         Me.TxtS3HBar.Text = ""
         '
-        'Txts3HLF
+        'TxtS3HLF
         '
-        Me.Txts3HLF.Location = New System.Drawing.Point(111, 144)
-        Me.Txts3HLF.Name = "Txts3HLF"
-        Me.Txts3HLF.Size = New System.Drawing.Size(89, 22)
-        Me.Txts3HLF.TabIndex = 18
-        Me.Txts3HLF.Text = ""
+        Me.TxtS3HLF.Location = New System.Drawing.Point(111, 144)
+        Me.TxtS3HLF.Name = "TxtS3HLF"
+        Me.TxtS3HLF.Size = New System.Drawing.Size(89, 22)
+        Me.TxtS3HLF.TabIndex = 18
+        Me.TxtS3HLF.Text = ""
         '
         'Label28
         '

@@ -217,7 +217,7 @@ Partial Public Class Slab
         TxtS3Waste.Text = ""
         CboS3Haunch.Text = ""
         CboS3Haunch.SelectedIndex = -1
-        Txts3HLF.Text = ""
+        TxtS3HLF.Text = ""
         TxtS3HBar.Text = ""
         CboS3HBarSize.Text = ""
         CboS3HBarSize.SelectedIndex = -1
@@ -464,16 +464,16 @@ Partial Public Class Slab
 
     End Sub
 
-    Private Sub Txts3HLF_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles Txts3HLF.Leave
-        If Txts3HLF.Text = "" Then
+    Private Sub TxtS3HLF_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles TxtS3HLF.Leave
+        If TxtS3HLF.Text = "" Then
             Exit Sub
         End If
 
-        If IsNumeric(Txts3HLF.Text) Then
+        If IsNumeric(TxtS3HLF.Text) Then
             Exit Sub
         Else
             MsgBox("Please use numbers only...", MsgBoxStyle.Critical, "ERROR")
-            Txts3HLF.Text = ""
+            TxtS3HLF.Text = ""
         End If
 
     End Sub

@@ -33,7 +33,7 @@ Partial Public Class Slab
         Me.TxtS3T.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DataSet11, "dataslab.s3t"))
         Me.TxtS3Waste.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DataSet11, "dataslab.s3w"))
         Me.CboS3Haunch.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DataSet11, "dataslab.S3HSize"))
-        Me.Txts3HLF.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DataSet11, "dataslab.S3HLF"))
+        Me.TxtS3HLF.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DataSet11, "dataslab.S3HLF"))
         Me.TxtS3HBar.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DataSet11, "dataslab.S3HBar"))
         Me.CboS3HBarSize.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DataSet11, "dataslab.S3BarSize"))
         Me.TxtS3TCY.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DataSet11, "dataslab.s3tcy"))

@@ -14,11 +14,7 @@ Partial Public Class Slab
     Friend WithEvents Label15 As System.Windows.Forms.Label
     Friend WithEvents CboS3Haunch As System.Windows.Forms.ComboBox
     Friend WithEvents Label9 As System.Windows.Forms.Label
-    ''' <summary>
-    ''' Txts3HLF differs in case from TxtS1HLF and TxtS2HLF. Because VB ignores case, it still
-    ''' follows the same naming pattern for lookups written by hand.
-    ''' </summary>
-    Friend WithEvents Txts3HLF As System.Windows.Forms.TextBox
+    Friend WithEvents TxtS3HLF As System.Windows.Forms.TextBox
     Friend WithEvents Label7 As System.Windows.Forms.Label
     Friend WithEvents CboS2Haunch As System.Windows.Forms.ComboBox
     Friend WithEvents TxtS2HLF As System.Windows.Forms.TextBox
@@ -40,10 +36,6 @@ Partial Public Class Slab
     Friend WithEvents GroupBox9 As System.Windows.Forms.GroupBox
     Friend WithEvents TxtS3SF As System.Windows.Forms.TextBox
     Friend WithEvents TxtS3T As System.Windows.Forms.TextBox
-    ''' <summary>
-    ''' Friend access exposes these commands and controls to any code in the same assembly, not just
-    ''' this form. A rename or type change must be checked across the project.
-    ''' </summary>
     Friend WithEvents OleDbSelectCommand1 As System.Data.OleDb.OleDbCommand
     Friend WithEvents TxtS2SF As System.Windows.Forms.TextBox
     Friend WithEvents TxtS2T As System.Windows.Forms.TextBox
@@ -58,14 +50,7 @@ Partial Public Class Slab
     Friend WithEvents Label6 As System.Windows.Forms.Label
     Friend WithEvents Label5 As System.Windows.Forms.Label
     Friend WithEvents BtnClose As System.Windows.Forms.Button
-    ''' <summary>
-    ''' DataSet11 is typed as FoundationEstimater2.DataSet1. Changing that class's name or namespace
-    ''' breaks this declaration.
-    ''' </summary>
     Friend WithEvents DataSet11 As FoundationEstimater2.DataSet1
-    ''' <summary>
-    ''' This container is the only member declared Private. Everything else here is Friend.
-    ''' </summary>
     Private components As System.ComponentModel.IContainer
 
 #End Region
