@@ -112,14 +112,14 @@ Partial Public Class walls2
         With Me.BindingContext(DataSet11, "Datawalls2")
             ' The currency manager clamps the position, so stepping past the last record leaves it
             ' on the last one.
-            .Position() = .Position + 1
+            .Position = .Position + 1
         End With
     End Sub
     Public Sub Reverse()
         ' The data member is written as in Forward: Mono's BindingContext tells members apart by case.
         With Me.BindingContext(DataSet11, "Datawalls2")
             ' Stepping back from the first record stays at position 0 for the same reason.
-            .Position() = .Position - 1
+            .Position = .Position - 1
         End With
     End Sub
 
